@@ -39,7 +39,7 @@ Public Class Form1
         refreshlogo() 'Calls a function that refreshes all of the boxes.
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         refreshlogo()  'Calls a function that refreshes all of the boxes.
 
         For i As Integer = 0 To 46  'loop to set every question as not answered yet.
@@ -54,12 +54,12 @@ Public Class Form1
     ''' </summary>
     Public Sub refreshlogo()
 
-        ' Points is converted to text implicitly here. The label is written before the floor below
-        ' is applied.
-        PointLBL.Text = Points 'displys the point total
+        ' The floor is applied before the label is written, so the label never shows less than 0.
+        ' Points is converted to text implicitly there.
         If Points < 0 Then
             Points = 0
         End If
+        PointLBL.Text = Points 'displys the point total
 
         ' Page must be 1, 2 or 3. Any other value leaves every box showing its previous image.
         Select Case page
