@@ -11,7 +11,6 @@ Public Class GameTests
     Private ReadOnly Game As Logo_quiz.Form1
 
     Public Sub New()
-        Dispose()
         Dim app As Object = Logo_quiz.My.MyProject.Application
         Invoke(app, "OnCreateMainForm")
         Game = app.GetType().GetProperty("MainForm", Hidden).GetValue(app)
@@ -28,7 +27,7 @@ Public Class GameTests
         End Get
     End Property
 
-    ''' <summary>Calls a control's protected On... method, as a click, key or tick would.</summary>
+    ''' <summary>Calls a protected method: OnCreateMainForm, or a control's On... as a click, key or tick would.</summary>
     Private Shared Sub Invoke(target As Object, method As String, ParamArray args() As Object)
         target.GetType().GetMethod(method, Hidden).Invoke(target, args)
     End Sub
