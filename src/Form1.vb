@@ -322,10 +322,9 @@ Public Class Form1
         End If
     End Sub
     ''' <summary>
-    ''' The Handles clause decides which box this handler serves, not its name. This one runs for
-    ''' PictureBox3.
+    ''' Runs for PictureBox3, as set by the Handles clause.
     ''' </summary>
-    Private Sub PictureBox11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox3.Click
+    Private Sub PictureBox3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox3.Click
         index = 3 + ((page - 1) * 15)
         If Answered(index) = False Then
             Form2.ShowDialog()
@@ -334,7 +333,7 @@ Public Class Form1
     ''' <summary>
     ''' Runs for PictureBox4, as set by the Handles clause.
     ''' </summary>
-    Private Sub PictureBox10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox4.Click
+    Private Sub PictureBox4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox4.Click
         index = 4 + ((page - 1) * 15)
         If Answered(index) = False Then
             Form2.ShowDialog()
@@ -343,7 +342,7 @@ Public Class Form1
     ''' <summary>
     ''' Runs for PictureBox5, as set by the Handles clause.
     ''' </summary>
-    Private Sub PictureBox9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox5.Click
+    Private Sub PictureBox5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox5.Click
         index = 5 + ((page - 1) * 15)
         If Answered(index) = False Then
             Form2.ShowDialog()
@@ -353,7 +352,7 @@ Public Class Form1
     ''' <summary>
     ''' Runs for PictureBox6, as set by the Handles clause.
     ''' </summary>
-    Private Sub PictureBox8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox6.Click
+    Private Sub PictureBox6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox6.Click
         index = 6 + ((page - 1) * 15)
         If Answered(index) = False Then
             Form2.ShowDialog()
@@ -371,7 +370,7 @@ Public Class Form1
     ''' <summary>
     ''' Runs for PictureBox8, as set by the Handles clause.
     ''' </summary>
-    Private Sub PictureBox6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox8.Click
+    Private Sub PictureBox8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox8.Click
         index = 8 + ((page - 1) * 15)
         If Answered(index) = False Then
             Form2.ShowDialog()
@@ -382,7 +381,7 @@ Public Class Form1
     ''' <summary>
     ''' Runs for PictureBox9, as set by the Handles clause.
     ''' </summary>
-    Private Sub PictureBox5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox9.Click
+    Private Sub PictureBox9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox9.Click
         index = 9 + ((page - 1) * 15)
         If Answered(index) = False Then
             Form2.ShowDialog()
@@ -392,7 +391,7 @@ Public Class Form1
     ''' <summary>
     ''' Runs for PictureBox10, as set by the Handles clause.
     ''' </summary>
-    Private Sub PictureBox4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox10.Click
+    Private Sub PictureBox10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox10.Click
         index = 10 + ((page - 1) * 15)
         If Answered(index) = False Then
             Form2.ShowDialog()
@@ -402,7 +401,7 @@ Public Class Form1
     ''' <summary>
     ''' Runs for PictureBox11, as set by the Handles clause. On page 3 it is logo 11 + 30 = 41.
     ''' </summary>
-    Private Sub PictureBox22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox11.Click
+    Private Sub PictureBox11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox11.Click
         index = 11 + ((page - 1) * 15)
         If Answered(index) = False Then
             Form2.ShowDialog()
@@ -412,7 +411,7 @@ Public Class Form1
     ''' <summary>
     ''' Runs for PictureBox12, as set by the Handles clause.
     ''' </summary>
-    Private Sub PictureBox21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox12.Click
+    Private Sub PictureBox12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox12.Click
         index = 12 + ((page - 1) * 15)
         If Answered(index) = False Then
             Form2.ShowDialog()
@@ -422,7 +421,7 @@ Public Class Form1
     ''' <summary>
     ''' Runs for PictureBox13, as set by the Handles clause.
     ''' </summary>
-    Private Sub PictureBox23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox13.Click
+    Private Sub PictureBox13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox13.Click
         index = 13 + ((page - 1) * 15)
         If Answered(index) = False Then
             Form2.ShowDialog()
@@ -432,7 +431,7 @@ Public Class Form1
     ''' <summary>
     ''' Runs for PictureBox14, as set by the Handles clause.
     ''' </summary>
-    Private Sub PictureBox24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox14.Click
+    Private Sub PictureBox14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox14.Click
         index = 14 + ((page - 1) * 15)
         If Answered(index) = False Then
             Form2.ShowDialog()
@@ -442,7 +441,7 @@ Public Class Form1
     ''' <summary>
     ''' Runs for PictureBox15, as set by the Handles clause. On page 3 it is logo 45, the last one.
     ''' </summary>
-    Private Sub PictureBox16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox15.Click
+    Private Sub PictureBox15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox15.Click
         index = 15 + ((page - 1) * 15)
         If Answered(index) = False Then
             Form2.ShowDialog()
