@@ -457,11 +457,10 @@ Public Class Form1
         ' The label text is the countdown itself, with no separate counter. It is converted to a
         ' number implicitly, so text that is not numeric would throw here.
         Dim time As Integer = Label7.Text 'sets the time to the number inside the label on the form
-        Dim one As Integer = 1 'sets 1 to a variable
 
         ' Once the label reaches 0 it is never decremented again.
         If Label7.Text > 0 Then 'only if the time is more than zero then the timer will decrease.
-            Label7.Text = time - one
+            Label7.Text = time - 1
             ' Checked right after the decrement, so the game ends on the tick that reaches 0, not
             ' one tick later.
             If Label7.Text = 0 Then 'after the time is 0, then a msgbox shows up saying how many points tehy got, and ends the program.
